@@ -193,6 +193,24 @@ Public Class frmTextTwist
         btnProceed.Enabled = False
         lblNotify.Text = ""
         scoreTotal = 0
+
+        ' Each tile's home is where the designer put it; answer slot k is above tile k, clear of
+        ' the tiles.
+        BL1 = Button1.Location
+        BL2 = Button2.Location
+        BL3 = Button3.Location
+        BL4 = Button4.Location
+        BL5 = Button5.Location
+        BL6 = Button6.Location
+        BL7 = Button7.Location
+        Dim slotY As Integer = BL1.Y - Button1.Height - 15
+        BL1a = New Point(BL1.X, slotY)
+        BL2b = New Point(BL2.X, slotY)
+        BL3c = New Point(BL3.X, slotY)
+        BL4d = New Point(BL4.X, slotY)
+        BL5e = New Point(BL5.X, slotY)
+        BL6f = New Point(BL6.X, slotY)
+        BL7g = New Point(BL7.X, slotY)
     End Sub
     ''' <summary>
     ''' When maximized, the full-screen hint is centred and blinks for five seconds through
@@ -450,6 +468,8 @@ Public Class frmTextTwist
                     ' word grouped by length.
                     RedoList()
                     ShowWords()
+                    lblScoreHolder.Text = scoreTotal.ToString
+                    Clear()
                     Exit Sub
                 End If
             Else
