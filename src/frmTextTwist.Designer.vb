@@ -111,7 +111,7 @@ Partial Class frmTextTwist
         Me.Button7.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Red
         Me.Button7.FlatAppearance.MouseOverBackColor = System.Drawing.Color.DarkRed
         Me.Button7.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button7.Font = New System.Drawing.Font("Lucida Console", 48.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button7.Font = New System.Drawing.Font("Lucida Console", 40.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button7.ForeColor = System.Drawing.Color.White
         Me.Button7.Location = New System.Drawing.Point(652, 150)
         Me.Button7.Name = "Button7"
@@ -127,7 +127,7 @@ Partial Class frmTextTwist
         Me.Button6.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Red
         Me.Button6.FlatAppearance.MouseOverBackColor = System.Drawing.Color.DarkRed
         Me.Button6.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button6.Font = New System.Drawing.Font("Lucida Console", 48.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button6.Font = New System.Drawing.Font("Lucida Console", 40.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button6.ForeColor = System.Drawing.Color.White
         Me.Button6.Location = New System.Drawing.Point(549, 150)
         Me.Button6.Name = "Button6"
@@ -163,7 +163,7 @@ Partial Class frmTextTwist
         Me.Button5.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Red
         Me.Button5.FlatAppearance.MouseOverBackColor = System.Drawing.Color.DarkRed
         Me.Button5.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button5.Font = New System.Drawing.Font("Lucida Console", 48.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button5.Font = New System.Drawing.Font("Lucida Console", 40.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button5.ForeColor = System.Drawing.Color.White
         Me.Button5.Location = New System.Drawing.Point(446, 150)
         Me.Button5.Name = "Button5"
@@ -189,7 +189,7 @@ Partial Class frmTextTwist
         Me.Button4.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Red
         Me.Button4.FlatAppearance.MouseOverBackColor = System.Drawing.Color.DarkRed
         Me.Button4.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button4.Font = New System.Drawing.Font("Lucida Console", 48.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button4.Font = New System.Drawing.Font("Lucida Console", 40.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button4.ForeColor = System.Drawing.Color.White
         Me.Button4.Location = New System.Drawing.Point(342, 150)
         Me.Button4.Name = "Button4"
@@ -215,7 +215,7 @@ Partial Class frmTextTwist
         Me.Button3.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Red
         Me.Button3.FlatAppearance.MouseOverBackColor = System.Drawing.Color.DarkRed
         Me.Button3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button3.Font = New System.Drawing.Font("Lucida Console", 48.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button3.Font = New System.Drawing.Font("Lucida Console", 40.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button3.ForeColor = System.Drawing.Color.White
         Me.Button3.Location = New System.Drawing.Point(240, 150)
         Me.Button3.Name = "Button3"
@@ -241,7 +241,7 @@ Partial Class frmTextTwist
         Me.Button2.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Red
         Me.Button2.FlatAppearance.MouseOverBackColor = System.Drawing.Color.DarkRed
         Me.Button2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button2.Font = New System.Drawing.Font("Lucida Console", 48.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button2.Font = New System.Drawing.Font("Lucida Console", 40.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button2.ForeColor = System.Drawing.Color.White
         Me.Button2.Location = New System.Drawing.Point(137, 150)
         Me.Button2.Name = "Button2"
@@ -258,7 +258,7 @@ Partial Class frmTextTwist
         Me.Button1.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Red
         Me.Button1.FlatAppearance.MouseOverBackColor = System.Drawing.Color.DarkRed
         Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button1.Font = New System.Drawing.Font("Lucida Console", 48.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button1.Font = New System.Drawing.Font("Lucida Console", 40.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Button1.ForeColor = System.Drawing.Color.White
         Me.Button1.Location = New System.Drawing.Point(34, 150)
         Me.Button1.Name = "Button1"
@@ -489,6 +489,7 @@ Partial Class frmTextTwist
         '
         Me.lstCorrectWords.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.lstCorrectWords.BackColor = System.Drawing.SystemColors.Window
         Me.lstCorrectWords.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.lstCorrectWords.Font = New System.Drawing.Font("Jing Jing", 20.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lstCorrectWords.FormattingEnabled = True
@@ -503,6 +504,7 @@ Partial Class frmTextTwist
         'lb1
         '
         Me.lb1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lb1.BackColor = System.Drawing.SystemColors.Window
         Me.lb1.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.lb1.Font = New System.Drawing.Font("Jing Jing", 12.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lb1.FormattingEnabled = True
