@@ -27,7 +27,7 @@ Public Class StartTests
     Public Sub AboutOpensAndOkClosesIt()
         GameWindow().Show()
         Dim about As Form = Nothing
-        WhileModal(Sub() ClickOn(GameWindow().lblAbout),
+        WhileModal(Sub() Raise(GameWindow().lblAbout, "OnClick"),
                    Sub(f)
                        about = f
                        Assert.IsType(Of Text_Twist.frmAbout)(f)
