@@ -242,6 +242,13 @@ Public Class frmTextTwist
             Me.Location = targetPoint
         End If
     End Sub
+    ''' <summary>
+    ''' Starts a drag on the window's own surface, keeping the grab point's offset in the form.
+    ''' </summary>
+    Private Sub frmTextTwist_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+        isDragging = True
+        pointClicked = New Point(e.X, e.Y)
+    End Sub
     Private Sub frmTextTwist_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         isDragging = False
     End Sub
