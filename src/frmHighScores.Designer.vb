@@ -34,6 +34,7 @@ Partial Class frmHighScores
         '
         'dgv
         '
+        Me.dgv.AllowUserToAddRows = False
         Me.dgv.AllowUserToResizeColumns = False
         Me.dgv.AllowUserToResizeRows = False
         Me.dgv.BackgroundColor = System.Drawing.Color.LightSteelBlue
