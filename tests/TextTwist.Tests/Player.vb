@@ -16,10 +16,16 @@ Module Player
     ''' Raises a protected event method such as OnClick, OnDoubleClick or a Timer's OnTick, as the
     ''' mouse or the clock would.
     ''' </summary>
-    Sub Raise(ByVal target As Object, ByVal onEvent As String)
-        target.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {EventArgs.Empty})
+    Sub Raise(ByVal target As Object, ByVal onEvent As String, Optional ByVal args As EventArgs = Nothing)
+        target.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {If(args, EventArgs.Empty)})
         Application.DoEvents()
     End Sub
+
+    ''' <summary>Clicks a label of the game window or Options and returns the window it opened.</summary>
+    Function Open(Of T As Form)(ByVal label As Label) As T
+        Raise(label, "OnClick")
+        Return Application.OpenForms.OfType(Of T).Last()
+    End Function
 
     ''' <summary>Shows the game window and clicks Start at the given difficulty.</summary>
     Function StartRound(Optional ByVal difficulty As Integer = 1) As Text_Twist.frmTextTwist
