@@ -24,7 +24,7 @@ Public Class HighScoreTests
     End Function
 
     Private Shared Function Rows(ByVal table As frmHighScores) As List(Of String)
-        Return table.dgv.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).
+        Return table.dgv.Rows.Cast(Of DataGridViewRow).
             Select(Function(r) String.Join(",", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))).ToList()
     End Function
 

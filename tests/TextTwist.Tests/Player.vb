@@ -44,7 +44,12 @@ Module Player
 
     ''' <summary>Every possible word of the round: the chosen word first, then the rest.</summary>
     Function PossibleWords() As List(Of String)
-        Return GameWindow().lb1.Items.Cast(Of Object).Select(Function(o) o.ToString).ToList()
+        Return ItemsOf(GameWindow().lb1)
+    End Function
+
+    ''' <summary>The words a list box shows, in order.</summary>
+    Function ItemsOf(ByVal list As ListBox) As List(Of String)
+        Return list.Items.Cast(Of Object).Select(Function(o) o.ToString).ToList()
     End Function
 
     ''' <summary>Clicks, in order, a tile at home for each letter of the word.</summary>

@@ -20,10 +20,6 @@ Public Class RoundTests
         Return words.OrderBy(Function(w) w.Length).ThenBy(Function(w) w, StringComparer.CurrentCulture).ToList()
     End Function
 
-    Private Shared Function Listed(ByVal game As Text_Twist.frmTextTwist) As List(Of String)
-        Return game.lstCorrectWords.Items.Cast(Of Object).Select(Function(o) o.ToString).ToList()
-    End Function
-
     <Fact>
     Public Sub StartDealsTheChosenWordAndCountsTheWords()
         Dim game As Text_Twist.frmTextTwist = StartRound()
@@ -69,7 +65,7 @@ Public Class RoundTests
         Submit(word)
         Assert.Equal(500, game.scoreTotal)
         Assert.Equal("500", game.lblScoreHolder.Text)
-        Assert.Equal({word}, Listed(game))
+        Assert.Equal({word}, ItemsOf(game.lstCorrectWords))
         Assert.Equal("Correct Word (" & word & ")", game.lblNotify.Text)
         Assert.Equal("Number of words to find ====>> " & (words.Count - 1), game.lblWordsToFind.Text)
         Assert.Equal("Words with 4 letters : " & (words.Where(Function(w) w.Length = 4).Count - 1), game.lblWordsWithFourLetters.Text)
@@ -98,7 +94,7 @@ Public Class RoundTests
         Assert.Equal("Sorry, this word is not supported in our dictionary (" & unknown & ")", game.lblNotify.Text)
 
         Assert.Equal(score, game.scoreTotal)
-        Assert.Equal({words(1)}, Listed(game))
+        Assert.Equal({words(1)}, ItemsOf(game.lstCorrectWords))
         Assert.Equal("", game.lblAnswer.Text)
     End Sub
 
@@ -146,7 +142,7 @@ Public Class RoundTests
         RunOutTheClock()
         Assert.Equal("0:00", game.lblTimeHolder.Text)
         Assert.StartsWith("You can proceed with the next round.", game.lblNotify.Text)
-        Assert.Equal(Grouped(words), Listed(game))
+        Assert.Equal(Grouped(words), ItemsOf(game.lstCorrectWords))
         Assert.True(game.btnProceed.Enabled)
     End Sub
 
@@ -178,7 +174,7 @@ Public Class RoundTests
         Assert.Equal("Number of words to find ====>> 0", game.lblWordsToFind.Text)
         Assert.Equal(words.Sum(Function(w) Points(w, words(0))), game.scoreTotal)
         Assert.Equal(game.scoreTotal.ToString, game.lblScoreHolder.Text)
-        Assert.Equal(Grouped(words), Listed(game))
+        Assert.Equal(Grouped(words), ItemsOf(game.lstCorrectWords))
         Assert.Equal("", game.lblAnswer.Text)
     End Sub
 
