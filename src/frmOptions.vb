@@ -58,9 +58,16 @@ Public Class frmOptions
 
 
     Private Sub frmOptions_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Each load resets difficulty to five letters, whatever the game's current Difficulty is.
-        ' Closing without changing it sets Difficulty back to 1.
-        rbFiveLetterWords.Checked = True
+        ' The radio buttons show the game's current Difficulty, so closing without changing them
+        ' keeps it.
+        Select Case frmTextTwist.Difficulty
+            Case 2
+                rbUseSixLetterWords.Checked = True
+            Case 3
+                rbUseSevenLetterWords.Checked = True
+            Case Else
+                rbFiveLetterWords.Checked = True
+        End Select
 
         ' The checkbox reflects the game window's current state, so closing without touching it
         ' leaves that state unchanged.

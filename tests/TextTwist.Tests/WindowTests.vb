@@ -21,6 +21,11 @@ Public Class WindowTests
         Assert.True(options.IsDisposed)
         Assert.Equal(3, game.Difficulty)
 
+        options = Open(Of frmOptions)(game.lblOptions)
+        Assert.True(options.rbUseSevenLetterWords.Checked)
+        Raise(options.lblClose, "OnClick")
+        Assert.Equal(3, game.Difficulty)
+
         game.btnNewGame.PerformClick()
         Assert.Equal(7, Tiles().Length)
         Assert.Equal(7, PossibleWords()(0).Length)
