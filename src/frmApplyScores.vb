@@ -21,8 +21,9 @@ Public Class frmApplyScores
 
         ' Append mode creates a missing file and keeps earlier scores.
         sw = My.Computer.FileSystem.OpenTextFileWriter(path, True)
-        ' Record format name,score,date is the field order frmHighScores reads.
-        sw.WriteLine(txtName.Text & "," & txtScore.Text & "," & txtDate.Text)
+        ' Record format name,score,date is the field order frmHighScores reads; a comma in the
+        ' name would add a field, so it is left out.
+        sw.WriteLine(txtName.Text.Replace(",", "") & "," & txtScore.Text & "," & txtDate.Text)
         sw.Close()
         ' Resets textboxes to empty strings.
         txtName.Text = String.Empty
@@ -53,14 +54,14 @@ Public Class frmApplyScores
     End Sub
 
     ''' <summary>
-    ''' Each name edit refills score and date and unlocks OK.
+    ''' Each name edit refills score and date, and unlocks OK while the name is not empty.
     ''' </summary>
     Private Sub txtName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtName.TextChanged
 
 
         ' Enabling OK button after user has typed in a name.
 
-        OKButton.Enabled = True
+        OKButton.Enabled = txtName.Text <> ""
 
         ' Puts score into score textbox.
         txtScore.Text = frmTextTwist.scoreTotal.ToString
