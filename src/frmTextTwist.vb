@@ -174,13 +174,15 @@ Public Class frmTextTwist
     End Sub
     ''' <summary>
     ''' KeyPreview is set on the form, so Escape reaches this handler even when a button has focus.
-    ''' Leaving full screen also unticks the full-screen box on frmOptions so the option matches the
-    ''' window.
+    ''' Leaving full screen also unticks the full-screen box on any open options window so the
+    ''' option matches the window.
     ''' </summary>
     Private Sub frmTextTwist_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyData = Keys.Escape Then
             Me.WindowState = FormWindowState.Normal
-            frmOptions.chkFullScreen.Checked = False
+            For Each f As frmOptions In Application.OpenForms.OfType(Of frmOptions)()
+                f.chkFullScreen.Checked = False
+            Next
         End If
     End Sub
     ''' <summary>
@@ -497,8 +499,8 @@ Public Class frmTextTwist
     End Sub
     ''' <summary>
     ''' Pausing stops the clock and disables Clear, Enter, Shuffle and Start, so nothing can be
-    ''' scored while paused. The tile buttons are not disabled here. Resume restarts the clock and
-    ''' enables the four buttons again.
+    ''' scored while paused. The tile buttons are not disabled here. Resume restarts the clock if a
+    ''' round is live and enables the four buttons again.
     ''' </summary>
     Private Sub btnPauseResume_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPauseResume.Click
         If btnPauseResume.Text = "Pause" Then
@@ -512,7 +514,9 @@ Public Class frmTextTwist
 
         Else
             btnPauseResume.Text = "Pause"
-            timerGame.Start()
+            If NowPlaying = True Then
+                timerGame.Start()
+            End If
 
             btnClear.Enabled = True
             btnEnter.Enabled = True
@@ -523,7 +527,8 @@ Public Class frmTextTwist
     End Sub
     ''' <summary>
     ''' Tile 1. A tile at its home point BL1 adds its letter to the answer and moves to the next
-    ''' free slot. A tile anywhere else goes back home and its letter is taken out of the answer.
+    ''' free slot. A tile anywhere else goes back home, its letter is taken out of the answer and
+    ''' the tiles in later slots move up one slot.
     ''' Button2 to Button7 repeat this with their own home points.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -531,7 +536,8 @@ Public Class frmTextTwist
             Select Case Me.Difficulty
                 Case 1
                     ' Step 1, for a tile that is away from home: clear the highest set flag so
-                    ' that one slot frees up. The blocks run from fewest to most filled slots.
+                    ' that one slot frees up; TakeBackLetter in step 2 moves the later tiles up, so
+                    ' that slot is the empty one. The blocks run from fewest to most filled slots.
                     ' Clearing flag k leaves a state that only an earlier, already passed block
                     ' matches, so at most one flag is cleared per click.
                     If AO1 = True And AO2 = False And AO3 = False And AO4 = False And AO5 = False Then
@@ -566,9 +572,7 @@ Public Class frmTextTwist
                         Button1.Location = BL1
                         Dim sTemp As String
                         sTemp = lblAnswer.Text
-                        ' With repeated letters, Replace removes every occurrence of this letter
-                        ' from the answer text, not only the one this tile added.
-                        sTemp = sTemp.Replace(Button1.Text, "")
+                        sTemp = TakeBackLetter(sTemp)
                         lblAnswer.Text = sTemp
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button1.Text
@@ -630,7 +634,7 @@ Public Class frmTextTwist
                         Button1.Location = BL1
                         Dim sTemp As String
                         sTemp = lblAnswer.Text
-                        sTemp = sTemp.Replace(Button1.Text, "")
+                        sTemp = TakeBackLetter(sTemp)
                         lblAnswer.Text = sTemp
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button1.Text
@@ -697,7 +701,7 @@ Public Class frmTextTwist
                         Button1.Location = BL1
                         Dim sTemp As String
                         sTemp = lblAnswer.Text
-                        sTemp = sTemp.Replace(Button1.Text, "")
+                        sTemp = TakeBackLetter(sTemp)
                         lblAnswer.Text = sTemp
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button1.Text
@@ -765,7 +769,7 @@ Public Class frmTextTwist
                         Button2.Location = BL2
                         Dim sTemp As String
                         sTemp = lblAnswer.Text
-                        sTemp = sTemp.Replace(Button2.Text, "")
+                        sTemp = TakeBackLetter(sTemp)
                         lblAnswer.Text = sTemp
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button2.Text
@@ -822,7 +826,7 @@ Public Class frmTextTwist
                         Button2.Location = BL2
                         Dim sTemp As String
                         sTemp = lblAnswer.Text
-                        sTemp = sTemp.Replace(Button2.Text, "")
+                        sTemp = TakeBackLetter(sTemp)
                         lblAnswer.Text = sTemp
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button2.Text
@@ -886,7 +890,7 @@ Public Class frmTextTwist
                         Button2.Location = BL2
                         Dim sTemp As String
                         sTemp = lblAnswer.Text
-                        sTemp = sTemp.Replace(Button2.Text, "")
+                        sTemp = TakeBackLetter(sTemp)
                         lblAnswer.Text = sTemp
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button2.Text
@@ -954,7 +958,7 @@ Public Class frmTextTwist
                         Button3.Location = BL3
                         Dim sTemp As String
                         sTemp = lblAnswer.Text
-                        sTemp = sTemp.Replace(Button3.Text, "")
+                        sTemp = TakeBackLetter(sTemp)
                         lblAnswer.Text = sTemp
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button3.Text
@@ -1012,7 +1016,7 @@ Public Class frmTextTwist
                         Button3.Location = BL3
                         Dim sTemp As String
                         sTemp = lblAnswer.Text
-                        sTemp = sTemp.Replace(Button3.Text, "")
+                        sTemp = TakeBackLetter(sTemp)
                         lblAnswer.Text = sTemp
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button3.Text
@@ -1079,7 +1083,7 @@ Public Class frmTextTwist
                         Button3.Location = BL3
                         Dim sTemp As String
                         sTemp = lblAnswer.Text
-                        sTemp = sTemp.Replace(Button3.Text, "")
+                        sTemp = TakeBackLetter(sTemp)
                         lblAnswer.Text = sTemp
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button3.Text
@@ -1147,7 +1151,7 @@ Public Class frmTextTwist
                         Button4.Location = BL4
                         Dim sTemp As String
                         sTemp = lblAnswer.Text
-                        sTemp = sTemp.Replace(Button4.Text, "")
+                        sTemp = TakeBackLetter(sTemp)
                         lblAnswer.Text = sTemp
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button4.Text
@@ -1205,7 +1209,7 @@ Public Class frmTextTwist
                         Button4.Location = BL4
                         Dim sTemp As String
                         sTemp = lblAnswer.Text
-                        sTemp = sTemp.Replace(Button4.Text, "")
+                        sTemp = TakeBackLetter(sTemp)
                         lblAnswer.Text = sTemp
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button4.Text
@@ -1272,7 +1276,7 @@ Public Class frmTextTwist
                         Button4.Location = BL4
                         Dim sTemp As String
                         sTemp = lblAnswer.Text
-                        sTemp = sTemp.Replace(Button4.Text, "")
+                        sTemp = TakeBackLetter(sTemp)
                         lblAnswer.Text = sTemp
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button4.Text
@@ -1340,7 +1344,7 @@ Public Class frmTextTwist
                         Button5.Location = BL5
                         Dim sTemp As String
                         sTemp = lblAnswer.Text
-                        sTemp = sTemp.Replace(Button5.Text, "")
+                        sTemp = TakeBackLetter(sTemp)
                         lblAnswer.Text = sTemp
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button5.Text
@@ -1398,7 +1402,7 @@ Public Class frmTextTwist
                         Button5.Location = BL5
                         Dim sTemp As String
                         sTemp = lblAnswer.Text
-                        sTemp = sTemp.Replace(Button5.Text, "")
+                        sTemp = TakeBackLetter(sTemp)
                         lblAnswer.Text = sTemp
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button5.Text
@@ -1464,7 +1468,7 @@ Public Class frmTextTwist
                         Button5.Location = BL5
                         Dim sTemp As String
                         sTemp = lblAnswer.Text
-                        sTemp = sTemp.Replace(Button5.Text, "")
+                        sTemp = TakeBackLetter(sTemp)
                         lblAnswer.Text = sTemp
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button5.Text
@@ -1537,7 +1541,7 @@ Public Class frmTextTwist
                         Button6.Location = BL6
                         Dim sTemp As String
                         sTemp = lblAnswer.Text
-                        sTemp = sTemp.Replace(Button6.Text, "")
+                        sTemp = TakeBackLetter(sTemp)
                         lblAnswer.Text = sTemp
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button6.Text
@@ -1603,7 +1607,7 @@ Public Class frmTextTwist
                         Button6.Location = BL6
                         Dim sTemp As String
                         sTemp = lblAnswer.Text
-                        sTemp = sTemp.Replace(Button6.Text, "")
+                        sTemp = TakeBackLetter(sTemp)
                         lblAnswer.Text = sTemp
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button6.Text
@@ -1682,7 +1686,7 @@ Public Class frmTextTwist
                         Button7.Location = BL7
                         Dim sTemp As String
                         sTemp = lblAnswer.Text
-                        sTemp = sTemp.Replace(Button7.Text, "")
+                        sTemp = TakeBackLetter(sTemp)
                         lblAnswer.Text = sTemp
                         Exit Sub
                     Else
@@ -2046,6 +2050,32 @@ Public Class frmTextTwist
     End Sub
 
     ''' <summary>
+    ''' Called by a tile handler once a placed tile is back home and the highest slot's flag is
+    ''' cleared. Takes out of the answer only the letter of the slot the tile left, and moves each
+    ''' tile in a later slot one slot left, so the answer still reads in slot order and the highest
+    ''' slot is the free one. Example: "S", "T", "O" in slots 1 to 3; "S" goes home, so "T" and "O"
+    ''' move to slots 1 and 2 and the answer becomes "TO".
+    ''' </summary>
+    Private Function TakeBackLetter(ByVal sAnswer As String) As String
+        Dim Slots() As Point = {BL1a, BL2b, BL3c, BL4d, BL5e, BL6f, BL7g}
+        Dim Tiles() As Button = {Button1, Button2, Button3, Button4, Button5, Button6, Button7}
+        Dim iFree As Integer = 0
+        Dim iSlot As Integer
+
+        ' The first slot that no tile stands on is the one the returned tile left.
+        While Array.Exists(Tiles, Function(b) b.Location = Slots(iFree))
+            iFree = iFree + 1
+        End While
+        For Each tile As Button In Tiles
+            iSlot = Array.IndexOf(Slots, tile.Location)
+            If iSlot > iFree Then
+                tile.Location = Slots(iSlot - 1)
+            End If
+        Next
+        Return sAnswer.Remove(iFree, 1)
+    End Function
+
+    ''' <summary>
     ''' Loads the four dictionary files from the Dic folder next to the executable, one word per
     ''' line. Called once, from the first NewGame.
     ''' </summary>
@@ -2086,8 +2116,9 @@ Public Class frmTextTwist
         sTemp = fnTemp.ReadLine
         While (sTemp IsNot Nothing)
             ' Each line advances the bar by its length plus 2 for a CR LF line end, so the bar
-            ' tracks bytes read. Example: a 5-letter line advances it by 7.
-            PB_Loading.Value = PB_Loading.Value + sTemp.Length + 2
+            ' tracks bytes read. Example: a 5-letter line advances it by 7. Bare LF ends or a last
+            ' line with no end count more than the file holds, so the value stops at Maximum.
+            PB_Loading.Value = Math.Min(PB_Loading.Maximum, PB_Loading.Value + sTemp.Length + 2)
             DicAll.Add(sTemp.ToString)
             sTemp = fnTemp.ReadLine
         End While
@@ -2095,7 +2126,7 @@ Public Class frmTextTwist
         Dic5L = New ArrayList
         sTemp = fnTemp2.ReadLine
         While (sTemp IsNot Nothing)
-            PB_Loading.Value = PB_Loading.Value + sTemp.Length + 2
+            PB_Loading.Value = Math.Min(PB_Loading.Maximum, PB_Loading.Value + sTemp.Length + 2)
             Dic5L.Add(sTemp.ToString)
             sTemp = fnTemp2.ReadLine
         End While
@@ -2104,7 +2135,7 @@ Public Class frmTextTwist
         Dic6L = New ArrayList
         sTemp = fnTemp3.ReadLine
         While (sTemp IsNot Nothing)
-            PB_Loading.Value = PB_Loading.Value + sTemp.Length + 2
+            PB_Loading.Value = Math.Min(PB_Loading.Maximum, PB_Loading.Value + sTemp.Length + 2)
             Dic6L.Add(sTemp.ToString)
             sTemp = fnTemp3.ReadLine
         End While
@@ -2113,7 +2144,7 @@ Public Class frmTextTwist
         Dic7L = New ArrayList
         sTemp = fnTemp4.ReadLine
         While (sTemp IsNot Nothing)
-            PB_Loading.Value = PB_Loading.Value + sTemp.Length + 2
+            PB_Loading.Value = Math.Min(PB_Loading.Maximum, PB_Loading.Value + sTemp.Length + 2)
             Dic7L.Add(sTemp.ToString)
             sTemp = fnTemp4.ReadLine
         End While
@@ -2169,15 +2200,15 @@ Public Class frmTextTwist
 
         Randomize()
         If Difficulty = 1 Then
-            iNum = Dic5L.Count - 1
+            iNum = Dic5L.Count
             RandNum = CInt(Int(iNum * Rnd()))
             ChoosenWord = Dic5L.Item(RandNum).ToString
         ElseIf Difficulty = 2 Then
-            iNum = Dic6L.Count - 1
+            iNum = Dic6L.Count
             RandNum = CInt(Int(iNum * Rnd()))
             ChoosenWord = Dic6L.Item(RandNum).ToString
         Else
-            iNum = Dic7L.Count - 1
+            iNum = Dic7L.Count
             RandNum = CInt(Int(iNum * Rnd()))
             ChoosenWord = Dic7L.Item(RandNum).ToString
         End If

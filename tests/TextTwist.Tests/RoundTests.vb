@@ -55,6 +55,32 @@ Public Class RoundTests
         Assert.Equal(second.Text, game.lblAnswer.Text)
     End Sub
 
+    ''' <summary>
+    ''' Deals until two tiles share a letter, places that letter, another tile and the second copy,
+    ''' returns the first copy, then places one more tile.
+    ''' </summary>
+    <Fact>
+    Public Sub AReturnedTileTakesOnlyItsOwnLetterAndTheLaterTilesMoveUp()
+        Dim game As Text_Twist.frmTextTwist = StartRound(3)
+        While Tiles().Select(Function(b) b.Text).Distinct().Count() = 7
+            game.NewGame()
+        End While
+        Dim homeY As Integer = Tiles()(0).Location.Y
+        Dim twins As Button() = Tiles().GroupBy(Function(b) b.Text).First(Function(g) g.Count() > 1).Take(2).ToArray()
+        Dim other As Button = Tiles().First(Function(b) b.Text <> twins(0).Text)
+
+        twins(0).PerformClick()
+        other.PerformClick()
+        twins(1).PerformClick()
+        twins(0).PerformClick()
+        Assert.Equal(other.Text & twins(1).Text, game.lblAnswer.Text)
+
+        Tiles().First(Function(b) b.Location.Y = homeY AndAlso b IsNot twins(0)).PerformClick()
+        Dim placed As Button() = Tiles().Where(Function(b) b.Location.Y <> homeY).OrderBy(Function(b) b.Location.X).ToArray()
+        Assert.Equal(3, placed.Select(Function(b) b.Location).Distinct().Count())
+        Assert.Equal(String.Concat(placed.Select(Function(b) b.Text)), game.lblAnswer.Text)
+    End Sub
+
     <Fact>
     Public Sub EnterScoresAPossibleWordByLengthAndListsIt()
         Dim game As Text_Twist.frmTextTwist = StartRound()

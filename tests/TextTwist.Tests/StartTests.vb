@@ -1,3 +1,4 @@
+Imports System.IO
 Imports System.Reflection
 
 Public Class StartTests
@@ -21,6 +22,27 @@ Public Class StartTests
         Assert.Equal("2:00", GameWindow().lblTimeHolder.Text)
         Assert.True(GameWindow().btnNewGame.Enabled)
         Assert.False(GameWindow().btnProceed.Enabled)
+    End Sub
+
+    ''' <summary>Dictionaries saved with bare line feeds and no line end after the last word.</summary>
+    <Fact>
+    Public Sub TheFirstStartLoadsDictionariesWithUnixLineEnds()
+        Dim files As String() = Directory.GetFiles(Path.Combine(Application.StartupPath, "Dic"))
+        Dim saved As List(Of Byte()) = files.Select(Function(f) File.ReadAllBytes(f)).ToList()
+        Try
+            For Each f As String In files
+                File.WriteAllText(f, String.Join(vbLf, File.ReadAllLines(f)))
+            Next
+            StartRound()
+            Assert.Equal(5, PossibleWords()(0).Length)
+            Assert.Equal(5, Tiles().Length)
+        Finally
+            CloseAll()
+            For i As Integer = 0 To files.Length - 1
+                File.Delete(files(i))
+                File.WriteAllBytes(files(i), saved(i))
+            Next
+        End Try
     End Sub
 
     <Fact>
