@@ -10,7 +10,7 @@ Public Class frmTextTwist
     ''' Window class style 0x20000. CreateParams ORs it into ClassStyle to give the borderless form
     ''' a drop shadow.
     ''' </summary>
-    Private Const CS_DROPSHADOW As Integer = 131072
+    Private Const CS_DROPSHADOW As Integer = &H20000
     ''' <summary>
     ''' Drag state for moving the borderless window. MouseMove reads it and MouseUp resets it.
     ''' </summary>
