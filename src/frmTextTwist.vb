@@ -1961,10 +1961,10 @@ Public Class frmTextTwist
     ''' on tile k + 1.
     ''' </summary>
     Public Sub Twist()
-        Dim ChoosenWordNum(CInt(Difficulty + 4)) As Integer
+        Dim ChoosenWordNum(Difficulty + 4) As Integer
         ' Declared with upper bound N, so it has N + 1 elements. Only indexes 0 to N - 1 are
         ' filled.
-        Dim UnusedNum(CInt(Difficulty + 4)) As Integer
+        Dim UnusedNum(Difficulty + 4) As Integer
         Dim Unique As Boolean
 
         Dim icount As Integer
@@ -1972,7 +1972,7 @@ Public Class frmTextTwist
         Dim iChoose As Integer
 
         'Reset UnusedNum Array
-        For icount = 0 To CInt(Difficulty + 4) - 1
+        For icount = 0 To Difficulty + 4 - 1
             ' Zero marks an empty entry. It cannot collide with a drawn position because draws
             ' start at 1.
             UnusedNum(icount) = 0
@@ -1982,14 +1982,14 @@ Public Class frmTextTwist
         Randomize()
         ' Draw and retry: a value already taken is rejected and drawn again. Example for N = 5:
         ' the draws 3, 3, 1, 5, 2, 5, 4 give UnusedNum = {3, 1, 5, 2, 4}.
-        For icount = 0 To (CInt(Difficulty + 4)) - 1
+        For icount = 0 To Difficulty + 4 - 1
             Do
                 ' Rnd returns a value in [0, 1), so Int(N * Rnd) + 1 lies in 1..N. This matches
                 ' Mid below, which counts positions from 1.
-                iChoose = CInt(Int(CInt(Difficulty + 4) * Rnd()) + 1)
+                iChoose = CInt(Int((Difficulty + 4) * Rnd()) + 1)
                 'Assume unique
                 Unique = True
-                For iIndex = 0 To CInt(Difficulty + 4) - 1
+                For iIndex = 0 To Difficulty + 4 - 1
                     If iChoose = UnusedNum(iIndex) Then
                         Unique = False
                         Exit For
@@ -2119,7 +2119,7 @@ Public Class frmTextTwist
             ' tracks bytes read. Example: a 5-letter line advances it by 7. Bare LF ends or a last
             ' line with no end count more than the file holds, so the value stops at Maximum.
             PB_Loading.Value = Math.Min(PB_Loading.Maximum, PB_Loading.Value + sTemp.Length + 2)
-            DicAll.Add(sTemp.ToString)
+            DicAll.Add(sTemp)
             sTemp = fnTemp.ReadLine
         End While
 
@@ -2127,7 +2127,7 @@ Public Class frmTextTwist
         sTemp = fnTemp2.ReadLine
         While (sTemp IsNot Nothing)
             PB_Loading.Value = Math.Min(PB_Loading.Maximum, PB_Loading.Value + sTemp.Length + 2)
-            Dic5L.Add(sTemp.ToString)
+            Dic5L.Add(sTemp)
             sTemp = fnTemp2.ReadLine
         End While
 
@@ -2136,7 +2136,7 @@ Public Class frmTextTwist
         sTemp = fnTemp3.ReadLine
         While (sTemp IsNot Nothing)
             PB_Loading.Value = Math.Min(PB_Loading.Maximum, PB_Loading.Value + sTemp.Length + 2)
-            Dic6L.Add(sTemp.ToString)
+            Dic6L.Add(sTemp)
             sTemp = fnTemp3.ReadLine
         End While
 
@@ -2145,7 +2145,7 @@ Public Class frmTextTwist
         sTemp = fnTemp4.ReadLine
         While (sTemp IsNot Nothing)
             PB_Loading.Value = Math.Min(PB_Loading.Maximum, PB_Loading.Value + sTemp.Length + 2)
-            Dic7L.Add(sTemp.ToString)
+            Dic7L.Add(sTemp)
             sTemp = fnTemp4.ReadLine
         End While
 
