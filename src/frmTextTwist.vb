@@ -570,10 +570,7 @@ Public Class frmTextTwist
                     ' BL1 is still True here because the tile has not moved yet.
                     If Button1.Location <> BL1 Then
                         Button1.Location = BL1
-                        Dim sTemp As String
-                        sTemp = lblAnswer.Text
-                        sTemp = TakeBackLetter(sTemp)
-                        lblAnswer.Text = sTemp
+                        lblAnswer.Text = TakeBackLetter(lblAnswer.Text)
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button1.Text
                         ' The first prefix pattern that matches picks the slot. With all five
@@ -632,10 +629,7 @@ Public Class frmTextTwist
                     ' below.
                     If Button1.Location <> BL1 Then
                         Button1.Location = BL1
-                        Dim sTemp As String
-                        sTemp = lblAnswer.Text
-                        sTemp = TakeBackLetter(sTemp)
-                        lblAnswer.Text = sTemp
+                        lblAnswer.Text = TakeBackLetter(lblAnswer.Text)
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button1.Text
                         If AO1 = False And AO2 = False And AO3 = False And AO4 = False And AO5 = False And AO6 = False Then
@@ -699,10 +693,7 @@ Public Class frmTextTwist
 
                     If Button1.Location <> BL1 Then
                         Button1.Location = BL1
-                        Dim sTemp As String
-                        sTemp = lblAnswer.Text
-                        sTemp = TakeBackLetter(sTemp)
-                        lblAnswer.Text = sTemp
+                        lblAnswer.Text = TakeBackLetter(lblAnswer.Text)
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button1.Text
 
@@ -767,10 +758,7 @@ Public Class frmTextTwist
 
                     If Button2.Location <> BL2 Then
                         Button2.Location = BL2
-                        Dim sTemp As String
-                        sTemp = lblAnswer.Text
-                        sTemp = TakeBackLetter(sTemp)
-                        lblAnswer.Text = sTemp
+                        lblAnswer.Text = TakeBackLetter(lblAnswer.Text)
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button2.Text
 
@@ -824,10 +812,7 @@ Public Class frmTextTwist
                     End If
                     If Button2.Location <> BL2 Then
                         Button2.Location = BL2
-                        Dim sTemp As String
-                        sTemp = lblAnswer.Text
-                        sTemp = TakeBackLetter(sTemp)
-                        lblAnswer.Text = sTemp
+                        lblAnswer.Text = TakeBackLetter(lblAnswer.Text)
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button2.Text
                         If AO1 = False And AO2 = False And AO3 = False And AO4 = False And AO5 = False And AO6 = False Then
@@ -888,10 +873,7 @@ Public Class frmTextTwist
                     End If
                     If Button2.Location <> BL2 Then
                         Button2.Location = BL2
-                        Dim sTemp As String
-                        sTemp = lblAnswer.Text
-                        sTemp = TakeBackLetter(sTemp)
-                        lblAnswer.Text = sTemp
+                        lblAnswer.Text = TakeBackLetter(lblAnswer.Text)
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button2.Text
 
@@ -956,10 +938,7 @@ Public Class frmTextTwist
 
                     If Button3.Location <> BL3 Then
                         Button3.Location = BL3
-                        Dim sTemp As String
-                        sTemp = lblAnswer.Text
-                        sTemp = TakeBackLetter(sTemp)
-                        lblAnswer.Text = sTemp
+                        lblAnswer.Text = TakeBackLetter(lblAnswer.Text)
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button3.Text
 
@@ -1014,10 +993,7 @@ Public Class frmTextTwist
 
                     If Button3.Location <> BL3 Then
                         Button3.Location = BL3
-                        Dim sTemp As String
-                        sTemp = lblAnswer.Text
-                        sTemp = TakeBackLetter(sTemp)
-                        lblAnswer.Text = sTemp
+                        lblAnswer.Text = TakeBackLetter(lblAnswer.Text)
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button3.Text
 
@@ -1081,10 +1057,7 @@ Public Class frmTextTwist
 
                     If Button3.Location <> BL3 Then
                         Button3.Location = BL3
-                        Dim sTemp As String
-                        sTemp = lblAnswer.Text
-                        sTemp = TakeBackLetter(sTemp)
-                        lblAnswer.Text = sTemp
+                        lblAnswer.Text = TakeBackLetter(lblAnswer.Text)
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button3.Text
 
@@ -1149,10 +1122,7 @@ Public Class frmTextTwist
 
                     If Button4.Location <> BL4 Then
                         Button4.Location = BL4
-                        Dim sTemp As String
-                        sTemp = lblAnswer.Text
-                        sTemp = TakeBackLetter(sTemp)
-                        lblAnswer.Text = sTemp
+                        lblAnswer.Text = TakeBackLetter(lblAnswer.Text)
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button4.Text
 
@@ -1207,10 +1177,7 @@ Public Class frmTextTwist
 
                     If Button4.Location <> BL4 Then
                         Button4.Location = BL4
-                        Dim sTemp As String
-                        sTemp = lblAnswer.Text
-                        sTemp = TakeBackLetter(sTemp)
-                        lblAnswer.Text = sTemp
+                        lblAnswer.Text = TakeBackLetter(lblAnswer.Text)
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button4.Text
 
@@ -1274,10 +1241,7 @@ Public Class frmTextTwist
 
                     If Button4.Location <> BL4 Then
                         Button4.Location = BL4
-                        Dim sTemp As String
-                        sTemp = lblAnswer.Text
-                        sTemp = TakeBackLetter(sTemp)
-                        lblAnswer.Text = sTemp
+                        lblAnswer.Text = TakeBackLetter(lblAnswer.Text)
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button4.Text
 
@@ -1342,10 +1306,7 @@ Public Class frmTextTwist
 
                     If Button5.Location <> BL5 Then
                         Button5.Location = BL5
-                        Dim sTemp As String
-                        sTemp = lblAnswer.Text
-                        sTemp = TakeBackLetter(sTemp)
-                        lblAnswer.Text = sTemp
+                        lblAnswer.Text = TakeBackLetter(lblAnswer.Text)
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button5.Text
 
@@ -1400,10 +1361,7 @@ Public Class frmTextTwist
 
                     If Button5.Location <> BL5 Then
                         Button5.Location = BL5
-                        Dim sTemp As String
-                        sTemp = lblAnswer.Text
-                        sTemp = TakeBackLetter(sTemp)
-                        lblAnswer.Text = sTemp
+                        lblAnswer.Text = TakeBackLetter(lblAnswer.Text)
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button5.Text
 
@@ -1466,10 +1424,7 @@ Public Class frmTextTwist
 
                     If Button5.Location <> BL5 Then
                         Button5.Location = BL5
-                        Dim sTemp As String
-                        sTemp = lblAnswer.Text
-                        sTemp = TakeBackLetter(sTemp)
-                        lblAnswer.Text = sTemp
+                        lblAnswer.Text = TakeBackLetter(lblAnswer.Text)
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button5.Text
 
@@ -1539,10 +1494,7 @@ Public Class frmTextTwist
 
                     If Button6.Location <> BL6 Then
                         Button6.Location = BL6
-                        Dim sTemp As String
-                        sTemp = lblAnswer.Text
-                        sTemp = TakeBackLetter(sTemp)
-                        lblAnswer.Text = sTemp
+                        lblAnswer.Text = TakeBackLetter(lblAnswer.Text)
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button6.Text
 
@@ -1605,10 +1557,7 @@ Public Class frmTextTwist
 
                     If Button6.Location <> BL6 Then
                         Button6.Location = BL6
-                        Dim sTemp As String
-                        sTemp = lblAnswer.Text
-                        sTemp = TakeBackLetter(sTemp)
-                        lblAnswer.Text = sTemp
+                        lblAnswer.Text = TakeBackLetter(lblAnswer.Text)
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button6.Text
 
@@ -1684,10 +1633,7 @@ Public Class frmTextTwist
 
                     If Button7.Location <> BL7 Then
                         Button7.Location = BL7
-                        Dim sTemp As String
-                        sTemp = lblAnswer.Text
-                        sTemp = TakeBackLetter(sTemp)
-                        lblAnswer.Text = sTemp
+                        lblAnswer.Text = TakeBackLetter(lblAnswer.Text)
                         Exit Sub
                     Else
                         lblAnswer.Text = lblAnswer.Text + Button7.Text
