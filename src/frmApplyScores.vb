@@ -34,7 +34,7 @@ Public Class frmApplyScores
 
     End Sub
 
-    Private Sub CancelButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         ' Resets textboxes to empty strings.
         txtName.Text = String.Empty
         txtScore.Text = String.Empty
