@@ -8,10 +8,10 @@ Module FormExtensions
 
     ''' <summary>
     ''' Gives the form rounded corners: its Region becomes a rounded rectangle whose corner arcs
-    ''' have the given radius (15, the radius the three forms declare).
+    ''' have the given radius.
     ''' </summary>
     <Extension()>
-    Public Sub RoundMyCorners(ByVal form As Form, Optional ByVal radius As Integer = 15)
+    Public Sub RoundMyCorners(ByVal form As Form, ByVal radius As Integer)
         Dim diameter As Integer = radius * 2
         Dim path As New GraphicsPath()
         path.AddArc(0, 0, diameter, diameter, 180, 90)

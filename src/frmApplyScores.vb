@@ -10,7 +10,7 @@ Public Class frmApplyScores
     Private Sub frmApplyScores_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Insures forms smooth edges.
-        RoundMyCorners()
+        RoundMyCorners(radius)
         OKButton.Enabled = False
     End Sub
 

@@ -75,7 +75,7 @@ Public Class frmHighScores
 
     Private Sub frmHighScores_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Insures forms smooth edges.
-        RoundMyCorners()
+        RoundMyCorners(radius)
         LoadGrid()
     End Sub
 

@@ -79,7 +79,7 @@ Public Class frmOptions
             chkFullScreen.ForeColor = Color.Black
         End If
 
-        RoundMyCorners()
+        RoundMyCorners(radius)
 
     End Sub
 
