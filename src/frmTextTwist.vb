@@ -356,7 +356,6 @@ Public Class frmTextTwist
     ''' </summary>
     Private Sub btnEnter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEnter.Click
         Dim iCnt As Integer
-        Dim lFound As Boolean
         Dim sTemp As String
 
         ' Nothing to check before the first round or after the round has ended.
@@ -1907,7 +1906,6 @@ Public Class frmTextTwist
     ''' on tile k + 1.
     ''' </summary>
     Public Sub Twist()
-        Dim ChoosenWordNum(Difficulty + 4) As Integer
         ' Declared with upper bound N, so it has N + 1 elements. Only indexes 0 to N - 1 are
         ' filled.
         Dim UnusedNum(Difficulty + 4) As Integer
